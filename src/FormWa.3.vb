@@ -1,0 +1,5 @@
+Partial Public Class FormWa
+    Inherits System.Windows.Forms.Form
+
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class FormWa
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,55 @@
+Partial Class FormWa
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LabelMai31 As System.Windows.Forms.Label
+    Friend WithEvents LabelMai7 As System.Windows.Forms.Label
+    Friend WithEvents LabelMai6 As System.Windows.Forms.Label
+    Friend WithEvents LabelMai5 As System.Windows.Forms.Label
+    Friend WithEvents LabelMai4 As System.Windows.Forms.Label
+    Friend WithEvents ButtonMaiKan As System.Windows.Forms.Button
+    Friend WithEvents LabelMai3 As System.Windows.Forms.Label
+    Friend WithEvents LabelMai2 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxMai3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxMai2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxMai1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxToki1 As System.Windows.Forms.TextBox
+    Friend WithEvents Timer As System.Windows.Forms.Timer
+    Friend WithEvents TextBoxToki2 As System.Windows.Forms.TextBox
+    Friend WithEvents ListBoxToki1 As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxToki2 As System.Windows.Forms.ListBox
+    Friend WithEvents ButtonTokiOnOff As System.Windows.Forms.Button
+    Friend WithEvents ListBoxSya As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxKan As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxRi As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxMai As System.Windows.Forms.ListBox
+    Friend WithEvents ListBoxTubo As System.Windows.Forms.ListBox
+    Friend WithEvents TabPageTyo As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageSou As System.Windows.Forms.TabPage
+    Friend WithEvents ListBoxToki3 As System.Windows.Forms.ListBox
+    Friend WithEvents PanelSyoki1 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButtonSyoki1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki7 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki8 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelSyoki2 As System.Windows.Forms.Label
+    Friend WithEvents LabelSyoki3 As System.Windows.Forms.Label
+    Friend WithEvents LabelSyoki4 As System.Windows.Forms.Label
+    Friend WithEvents PanelSyoki2 As System.Windows.Forms.Panel
+    Friend WithEvents PanelSyoki3 As System.Windows.Forms.Panel
+    Friend WithEvents RadioButtonSyoki23 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki22 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki11 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki13 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki12 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki21 As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelSyoki6 As System.Windows.Forms.Label
+    Friend WithEvents LabelSyoki5 As System.Windows.Forms.Label
+    Friend WithEvents RadioButtonSyoki34 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki37 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki39 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki38 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButtonSyoki36 As System.Windows.Forms.RadioButton
+End Class
