@@ -355,7 +355,7 @@ Partial Public Class FormWa
         ' month/day, for example "6/15". A save ends at that empty row, so it never writes the
         ' date, but it does write the current year into the last row.
         Wareki(4, LineCnt - 1) = Year(Today())
-        Wareki(5, LineCnt) = Month(Today()) & "/" & Day(Today())
+        Wareki(5, LineCnt) = Month(Today()) & "/" & Microsoft.VisualBasic.Day(Today())
         ' The slot after the last group gets the same current year and date, so the newest group
         ' always ends today.
         Wazi(1, Kugiri1) = Wareki(4, LineCnt - 1)

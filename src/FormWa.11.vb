@@ -1,5 +1,4 @@
 Imports VALRAREL.PPCImeSetup
-Imports System.IO.File
 Imports System.Math
 Partial Public Class FormWa
     Inherits System.Windows.Forms.Form
