@@ -304,6 +304,7 @@ Partial Public Class FormWa
         Dim LineCnt As Integer = 1
         Csv1 = CsvWP.ReadLine
         '１行ずつ処理
+        ListBoxWa.Items.Clear()
 
         Do
             Dim HairetuCnt As Integer = 0

@@ -14,7 +14,7 @@ Module Ui
     ''' <summary>
     ''' Runs act and answers each dialog it opens with the next of answers: the button captioned
     ''' so is clicked, and where the dialog has a text box the answer is typed there and OK clicked.
-    ''' Returns each dialog's caption and message.
+    ''' A dialog past the last answer is closed, and fails the test. Returns each dialog's caption and message.
     ''' </summary>
     Function Answering(act As Action, ParamArray answers() As String) As List(Of String)
         Dim seen As New List(Of String)
@@ -23,10 +23,11 @@ Module Ui
         AddHandler timer.Tick,
             Sub()
                 For Each dialog As Form In New ArrayList(Application.OpenForms)
-                    If TypeOf dialog Is FormWa OrElse handled.Contains(dialog) OrElse seen.Count >= answers.Length Then Continue For
+                    If TypeOf dialog Is FormWa OrElse handled.Contains(dialog) Then Continue For
                     handled.Add(dialog)
                     Dim message = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                     seen.Add(dialog.Text & "|" & If(message Is Nothing, "", CStr(message.GetValue(dialog))))
+                    If seen.Count > answers.Length Then dialog.Close() : Continue For
                     Dim answer = answers(seen.Count - 1)
                     For Each c As Control In dialog.Controls
                         If TypeOf c Is TextBox Then c.Text = answer : answer = "OK"
@@ -42,6 +43,7 @@ Module Ui
         Finally
             timer.Dispose()
         End Try
+        Assert.Equal(answers.Length, seen.Count)
         Return seen
     End Function
 End Module
