@@ -53,6 +53,21 @@ Partial Public Class FormWa
     End Sub
 #End Region
 
+#Region "FormWa_Closing(Closingで発生)"
+
+    '****************************************
+    '    Summary : アプリケーション終了時に発生、終了時の入力設定(SyoSet(3))にする
+    '         
+    '    Return : None         
+    '    Argument :  None
+    '****************************************
+
+    Private Sub FormWa_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
+        Dim IMEObj As New PPCImeSetup
+        IMEObj.SipSelector(SyoSet(3), SyoSet(8))
+    End Sub
+#End Region
+
 #Region "VALRARELYomikomi(アプリケーション開始時)"
 
     '****************************************
@@ -437,7 +452,7 @@ Partial Public Class FormWa
                 SyoSet(0) = 4
             Case "里"
                 SyoSet(0) = 5
-            Case "マイ"
+            Case "マイル"
                 SyoSet(0) = 6
             Case "時刻"
                 SyoSet(0) = 7
@@ -451,7 +466,7 @@ Partial Public Class FormWa
             Case "ローマ字記号"
                 SyoSet(1) = 6
 
-            Case "日なし"
+            Case "漢なし"
                 SyoSet(2) = 0
             Case "かな変換"
                 SyoSet(2) = 1

@@ -32,10 +32,10 @@ Partial Public Class FormWa
 	End Sub
        
 	''' <summary>
-	''' VB array bounds are upper indices, not counts, so this holds nine elements, 0 to 8. Any
-	''' index past 8 throws IndexOutOfRangeException.
+	''' This holds nine elements, 0 to 8. Any index past 8 throws IndexOutOfRangeException.
+	''' SyoSet(4) and SyoSet(5) start at the designer's point sizes, since FontSet cannot use 0.
 	''' </summary>
-	Dim SyoSet(8) As Integer
+	Dim SyoSet() As Integer = {0, 0, 0, 0, 8, 9, 0, 0, 0}
 	Dim WarHozInd As Integer = 0
 	''' <summary>
 	''' Both bounds are inclusive: the first index runs 0 to 7 and the second 0 to 260, giving 8
