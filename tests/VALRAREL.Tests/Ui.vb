@@ -12,6 +12,15 @@ Module Ui
     End Function
 
     ''' <summary>
+    ''' Types text into a box as a user would (the box gets the focus first) and presses the button.
+    ''' </summary>
+    Sub Convert(box As TextBox, text As String, button As Button)
+        box.Focus()
+        box.Text = text
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>
     ''' Runs act and answers each dialog it opens with the next of answers: the button captioned
     ''' so is clicked, and where the dialog has a text box the answer is typed there and OK clicked.
     ''' A dialog past the last answer is closed, and fails the test. Returns each dialog's caption and message.

@@ -2,12 +2,6 @@ Imports System.Drawing
 Imports System.IO
 
 Public Class UnitTests
-    Private Shared Sub Convert(box As TextBox, text As String, button As Button)
-        box.Focus()
-        box.Text = text
-        button.PerformClick()
-    End Sub
-
     <Fact>
     Sub ShakuPageConvertsLengths()
         Using f = Ui.Start()
@@ -21,7 +15,7 @@ Public Class UnitTests
             Convert(f.TextBoxSya3, "10", f.ButtonSyaKan)
             Assert.Equal({"3", "3", "0"}, {f.TextBoxSya1.Text, f.TextBoxSya2.Text, f.TextBoxSya8.Text})
             f.TextBoxSya9.Text = ""
-            Dim seen = Ui.Answering(Sub() Convert(f.TextBoxSya9, "", f.ButtonSyaKan), "OK")
+            Ui.Answering(Sub() Convert(f.TextBoxSya9, "", f.ButtonSyaKan), "OK")
             Assert.Equal("3", f.TextBoxSya1.Text)
         End Using
     End Sub

@@ -5,21 +5,15 @@ Public Class WarekiTests
         Return f.ListBoxWa.FindString(name & " ")
     End Function
 
-    Private Shared Sub Convert(f As FormWa, box As TextBox, text As String)
-        box.Focus()
-        box.Text = text
-        f.ButtonWaKan.PerformClick()
-    End Sub
-
     <Fact>
     Sub WesternYearGivesEraYearAgeAndZodiac()
         Using f = Ui.Start()
             Assert.Equal(249, f.ListBoxWa.Items.Count)
-            Convert(f, f.TextBoxWa1, "1989")
+            Convert(f.TextBoxWa1, "1989", f.ButtonWaKan)
             Assert.Equal("平成 へいせい", f.ListBoxWa.SelectedItem)
             Assert.Equal("1", f.TextBoxWa2.Text)
             Assert.Contains("干支は 巳", f.LabelWa6.Text)
-            Convert(f, f.TextBoxWa1, "645")
+            Convert(f.TextBoxWa1, "645", f.ButtonWaKan)
             Assert.Equal("大化 たいか", f.ListBoxWa.SelectedItem)
             Assert.Equal("1", f.TextBoxWa2.Text)
         End Using
@@ -29,7 +23,7 @@ Public Class WarekiTests
     Sub EraYearGivesWesternYear()
         Using f = Ui.Start()
             f.ListBoxWa.SelectedIndex = Era(f, "昭和")
-            Convert(f, f.TextBoxWa2, "64")
+            Convert(f.TextBoxWa2, "64", f.ButtonWaKan)
             Assert.Equal("1989", f.TextBoxWa1.Text)
         End Using
     End Sub
@@ -89,7 +83,7 @@ Public Class WarekiTests
     <Fact>
     Sub NorthernAndSouthernCourtsAskWhichEraIsMeant()
         Using f = Ui.Start()
-            Dim seen = Ui.Answering(Sub() Convert(f, f.TextBoxWa1, "1340"), "No")
+            Dim seen = Ui.Answering(Sub() Convert(f.TextBoxWa1, "1340", f.ButtonWaKan), "No")
             Assert.Equal("鎌倉時代終盤～南北朝時代|南朝時代   興国 こうこく", seen(0))
             Assert.Equal("暦応 りゃくおう", f.ListBoxWa.SelectedItem)
             Assert.Equal("3", f.TextBoxWa2.Text)
@@ -100,10 +94,10 @@ Public Class WarekiTests
     Sub EraYearOutsideTheEraOrYearBeforeAnyEraIsRefused()
         Using f = Ui.Start()
             f.ListBoxWa.SelectedIndex = Era(f, "昭和")
-            Convert(f, f.TextBoxWa2, "64")
-            Dim seen = Ui.Answering(Sub() Convert(f, f.TextBoxWa2, "65"), "OK")
+            Convert(f.TextBoxWa2, "64", f.ButtonWaKan)
+            Dim seen = Ui.Answering(Sub() Convert(f.TextBoxWa2, "65", f.ButtonWaKan), "OK")
             Assert.Equal("昭和|昭和は 1～64 年までです", seen(0))
-            seen = Ui.Answering(Sub() Convert(f, f.TextBoxWa1, "600"), "OK")
+            seen = Ui.Answering(Sub() Convert(f.TextBoxWa1, "600", f.ButtonWaKan), "OK")
             Assert.Equal("年号|該当する年号はありません", seen(0))
         End Using
     End Sub
@@ -111,7 +105,7 @@ Public Class WarekiTests
     <Fact>
     Sub ThisYearIsFoundInTheLastRow()
         Using f = Ui.Start()
-            Convert(f, f.TextBoxWa1, CStr(Today.Year))
+            Convert(f.TextBoxWa1, CStr(Today.Year), f.ButtonWaKan)
             Assert.Equal(248, f.ListBoxWa.SelectedIndex)
             Assert.Equal(CStr(Today.Year - 2018), f.TextBoxWa2.Text)
         End Using
