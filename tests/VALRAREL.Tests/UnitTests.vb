@@ -175,6 +175,7 @@ Public Class UnitTests
             Assert.Equal(6, f.TabControlWa.SelectedIndex)
             f.MITyo.PerformClick()
             Assert.Equal(11, f.TabControlWa.SelectedIndex)
+            Assert.StartsWith("バージョン情報|和暦・尺貫 v4.5.1 cf1", Ui.Answering(Sub() f.MIVer.PerformClick(), "OK")(0))
             Ui.Answering(Sub() f.MIEnd.PerformClick(), "No")
             Assert.True(f.Visible)
             Ui.Answering(Sub() f.MIEnd.PerformClick(), "Yes")
