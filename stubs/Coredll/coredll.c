@@ -6,11 +6,10 @@
 
 typedef struct { unsigned char bytes[16]; } guid_t;
 
-static int32_t sip_flags;
 static guid_t current_im;
 static struct { int32_t conversion, sentence; } ime_context;
 
-int32_t SipShowIM(int32_t flags) { sip_flags = flags; return 1; }
+int32_t SipShowIM(int32_t flags) { (void)flags; return 1; }
 int32_t SipGetCurrentIM(guid_t *clsid) { *clsid = current_im; return 1; }
 int32_t SipSetCurrentIM(guid_t *clsid) { current_im = *clsid; return 1; }
 
