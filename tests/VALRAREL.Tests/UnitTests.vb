@@ -182,4 +182,19 @@ Public Class UnitTests
             Assert.True(f.IsDisposed)
         End Using
     End Sub
+
+    <Fact>
+    Sub ArrowKeysStepThroughPagesAndEnterTogglesTheInputPanel()
+        Using f = Ui.Start()
+            Dim press = Sub(key As Keys) GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
+            Assert.Equal(0, f.TabControlWa.SelectedIndex)
+            press(Keys.Down)
+            Assert.Equal(1, f.TabControlWa.SelectedIndex)
+            press(Keys.Up)
+            Assert.Equal(0, f.TabControlWa.SelectedIndex)
+            Dim enabled = f.InputPanel.Enabled
+            press(Keys.Enter)
+            Assert.Equal(Not enabled, f.InputPanel.Enabled)
+        End Using
+    End Sub
 End Class
