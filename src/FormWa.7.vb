@@ -652,7 +652,7 @@ Partial Public Class FormWa
         Me.ListBoxTubo.Items.Add("")
         Me.ListBoxTubo.Items.Add("ha（ヘクタール）・・・1ha＝100a")
         Me.ListBoxTubo.Items.Add("a（アール）・・・1a＝100㎡")
-        Me.ListBoxTubo.Items.Add("㎡（平方メートル）・・・1㎡＝1,000c㎡")
+        Me.ListBoxTubo.Items.Add("㎡（平方メートル）・・・1㎡＝10,000c㎡")
         Me.ListBoxTubo.Items.Add("c㎡（平方センチメートル）")
         Me.ListBoxTubo.Items.Add("")
         Me.ListBoxTubo.Items.Add("エーカー（ac）")

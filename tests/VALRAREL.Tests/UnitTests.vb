@@ -60,6 +60,7 @@ Public Class UnitTests
             f.TabControlWa.SelectedIndex = 4
             Convert(f.TextBoxTubo5, "1", f.ButtonTuboKan)
             Assert.Equal({"10,000", "3,024.99", "1", "0.08", "2.47"}, {f.TextBoxTubo1.Text, f.TextBoxTubo2.Text, f.TextBoxTubo3.Text, f.TextBoxTubo4.Text, f.TextBoxTubo6.Text})
+            Assert.True(f.ListBoxTubo.Items.Contains("㎡（平方メートル）・・・1㎡＝10,000c㎡"))
         End Using
     End Sub
 
