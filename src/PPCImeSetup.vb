@@ -167,7 +167,7 @@ Public Class PPCImeSetup
                 Dim stRKana As New Guid(orgSIP_ROMA)
                 SipSetCurrentIM(stRKana)
                 hContext = ImmGetContext(hWnd)
-                ImmSetConversionStatus(hContext, IME_CMODE_ALPHANUMERIC, 0)
+                ImmSetConversionStatus(hContext, IME_CMODE_NATIVE Or IME_CMODE_FULLSHAPE, 0)
                 ImmReleaseContext(hWnd, hContext)
                 SipSelector2("かな")
             Case 6  'Kigou2

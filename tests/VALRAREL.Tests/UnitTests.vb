@@ -109,6 +109,7 @@ Public Class UnitTests
     End Sub
 
     Private Declare Function SipGetCurrentIM Lib "Coredll.dll" (ByRef tCLSID As Guid) As Boolean
+    Private Declare Function ImmGetContext Lib "Coredll.dll" (ByVal hWnd As IntPtr) As IntPtr
 
     <Fact>
     Sub SettingsAreSavedAppliedOnExitAndRestoredAtStart()
@@ -131,6 +132,8 @@ Public Class UnitTests
             Dim im As Guid
             SipGetCurrentIM(im)
             Assert.Equal(New Guid("bde4f120-5fcb-11d3-bf7d-00c04f395b9e"), im)
+            ' ローマ無変 is kana without conversion (native, full-width), read from the stand-in's context.
+            Assert.Equal(9, Runtime.InteropServices.Marshal.ReadInt32(ImmGetContext(IntPtr.Zero)))
             Using f = Ui.Start()
                 Assert.Equal(6, f.TabControlWa.SelectedIndex)
                 Assert.True(f.RadioButtonSyoki7.Checked AndAlso f.RadioButtonSyoki21.Checked AndAlso f.RadioButtonSyoki36.Checked)
