@@ -14,9 +14,9 @@ Partial Public Class FormWa
         ' Arrow keys step through the tabs one at a time. Enter toggles the soft input panel.
         Select Case e.KeyCode
             Case Keys.Left, Keys.Up
-                TabControlWa.SelectedIndex -= 1
+                If TabControlWa.SelectedIndex > 0 Then TabControlWa.SelectedIndex -= 1
             Case Keys.Right, Keys.Down
-                TabControlWa.SelectedIndex += 1
+                If TabControlWa.SelectedIndex < TabControlWa.TabCount - 1 Then TabControlWa.SelectedIndex += 1
             Case Keys.Enter
                 InputPanel.Enabled = Not (InputPanel.Enabled)
         End Select

@@ -191,6 +191,7 @@ Public Class UnitTests
     Sub ArrowKeysStepThroughPagesAndEnterTogglesTheInputPanel()
         Using f = Ui.Start()
             Dim press = Sub(key As Keys) GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New KeyEventArgs(key)})
+            press(Keys.Up)
             Assert.Equal(0, f.TabControlWa.SelectedIndex)
             press(Keys.Down)
             Assert.Equal(1, f.TabControlWa.SelectedIndex)
