@@ -401,9 +401,13 @@ Partial Public Class FormWa
         Dim CsvWarekiTmp As String
 
         CsvWP = New System.IO.StreamWriter(FullFileName(1), False, System.Text.Encoding.Unicode)
-        ' The header line is "和暦データ" followed by the label text. On the next load, field 2 of this
-        ' line decides whether the label is filled.
-        CsvWP.WriteLine("和暦データ" & "," & LabelWa10.Text)
+        If Err.Number <> 0 Then
+            MsgBox("和暦の保存(VALRAREL4Wareki.csv)に失敗しました", MsgBoxStyle.OKOnly, "和暦の保存")
+            Exit Sub
+        End If
+        ' The header line is "和暦データ", "和暦データを更新" and the time of this save. On the next
+        ' load, fields 1 and 2 of this line become the label text.
+        CsvWP.WriteLine("和暦データ" & "," & "和暦データを更新" & "," & Now)
 
         Do
             CsvWarekiTmp = ""
@@ -419,7 +423,7 @@ Partial Public Class FormWa
 
         CsvWP.Close()
 
-        ' This label text becomes the header's second field on the next save.
+        ' The label shows the same text as the header's fields 1 and 2.
         LabelWa10.Text = "和暦データを更新 " & Now
         ButtonWarekiHoz.Visible = False
 
