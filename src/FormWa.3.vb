@@ -1,5 +1,0 @@
-Partial Public Class FormWa
-    Inherits System.Windows.Forms.Form
-
-
-End Class
