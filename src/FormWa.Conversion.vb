@@ -112,13 +112,13 @@ Partial Public Class FormWa
     End Sub
 
     Private Sub TBWareki_In(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBoxWa3.GotFocus
-        Dim PPCImeSetup1 As New VALRAREL.PPCImeSetup
+        Dim IMEObj As New PPCImeSetup
         If DisplyFg = True Then
             TextBoxWa3.Location = New System.Drawing.Point(2, 138)
         Else
             TextBoxWa3.Location = New System.Drawing.Point(240, 6)
         End If
-        PPCImeSetup1.SipSelector(SyoSet(2), SyoSet(8))
+        IMEObj.SipSelector(SyoSet(2), SyoSet(8))
         InputPanel.Enabled = True
         ' With 0 here, a later convert click runs no conversion until another value is set.
         UpDoFg = 0

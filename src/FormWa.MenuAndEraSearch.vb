@@ -113,7 +113,7 @@ Partial Public Class FormWa
                                 ListBoxToki3.Size = New System.Drawing.Size(236, 44)
                             End If
                         Case Else
-                            Response = MsgBox("このページでは説明はありません", 0, "説明")
+                            Response = MsgBox("このページでは説明はありません", MsgBoxStyle.OKOnly, "説明")
                     End Select
 
                 Else
@@ -189,25 +189,25 @@ Partial Public Class FormWa
                                 ListBoxToki3.Size = New System.Drawing.Size(120, 110)
                             End If
                         Case Else
-                            Response = MsgBox("このページでは説明はありません", 0, "説明")
+                            Response = MsgBox("このページでは説明はありません", MsgBoxStyle.OKOnly, "説明")
                     End Select
                 End If
 
             Case "和暦の読込(VALRAREL4Wareki.csv)"
-                ' Style 4 shows Yes/No, and the load runs only on Yes.
-                Response = MsgBox("VALRAREL4Wareki.csvを読込みます", 4, "和暦の読込")
+                ' The load runs only on Yes.
+                Response = MsgBox("VALRAREL4Wareki.csvを読込みます", MsgBoxStyle.YesNo, "和暦の読込")
                 If Response = MsgBoxResult.Yes Then
                     VALRARELWarekiYomikomi()  '和暦読込
                 End If
 
             Case "和暦の保存(VALRAREL4Wareki.csv)"
-                Response = MsgBox("VALRAREL4Wareki.csvを保存します", 4, "和暦の保存")
+                Response = MsgBox("VALRAREL4Wareki.csvを保存します", MsgBoxStyle.YesNo, "和暦の保存")
                 If Response = MsgBoxResult.Yes Then
                     VALRARELWarekiHozon()  '和暦保存
                 End If
 
             Case "終了"
-                Response = MsgBox("和暦・尺貫を終了します", 4, "和暦・尺貫")
+                Response = MsgBox("和暦・尺貫を終了します", MsgBoxStyle.YesNo, "和暦・尺貫")
                 If Response = MsgBoxResult.Yes Then
                     Close()
                 End If
@@ -215,7 +215,7 @@ Partial Public Class FormWa
             Case "バージョン情報"
                 Response = MsgBox("和暦・尺貫 v4.5.1 cf1" & vbCrLf &
                                     "作成 2012年04月30日" & vbCrLf &
-                                    ".NET Compact Framework 1.0版", 0, "バージョン情報")
+                                    ".NET Compact Framework 1.0版", MsgBoxStyle.OKOnly, "バージョン情報")
         End Select
     End Sub
 
@@ -296,8 +296,7 @@ Partial Public Class FormWa
 
         InputPanel.Enabled = False
         Dim IMEObj As PPCImeSetup
-        Dim Button1 As System.Windows.Forms.Button = CType(eventSender, System.Windows.Forms.Button)
-        Select Case Button1.Text
+        Select Case CType(eventSender, System.Windows.Forms.Button).Text
             Case "あ"
                 ButtonWareki(1)
             Case "か"
@@ -368,16 +367,16 @@ Partial Public Class FormWa
             Or 0 < InStr(Wareki(7, I), moji)) Then
                 If index <> 11 Then
                     Response = MsgBox(Wareki(0, I) & "時代" & vbCrLf _
-                                & Wareki(1, I) & " " & Wareki(2, I), 3, "年号  " & moji & " の検索")
+                                & Wareki(1, I) & " " & Wareki(2, I), MsgBoxStyle.YesNoCancel, "年号  " & moji & " の検索")
                 Else
                     Response = MsgBox(Wareki(0, I) & "時代" & vbCrLf _
                                 & Wareki(1, I) & " " & Wareki(2, I) & " " _
                                 & Wareki(3, I) & "～" & Wareki(4, I) & vbCrLf _
-                                & Wareki(6, I) & vbCrLf & Wareki(7, I), 3, moji & " の検索")
+                                & Wareki(6, I) & vbCrLf & Wareki(7, I), MsgBoxStyle.YesNoCancel, moji & " の検索")
                 End If
 
-                ' Style 3 is Yes/No/Cancel. Yes jumps to the row and stops, No goes on to the next
-                ' match, and Cancel stops without moving.
+                ' Yes jumps to the row and stops, No goes on to the next match, and Cancel stops
+                ' without moving.
                 Select Case Response
                     Case MsgBoxResult.Yes
                         ' TopIndex scrolls the row to the top first. Setting SelectedIndex then
@@ -393,7 +392,7 @@ Partial Public Class FormWa
             End If
         Next
         If 250 <= I Then
-            Response = MsgBox(moji & " の検索が終了しました", 0, "検索")
+            Response = MsgBox(moji & " の検索が終了しました", MsgBoxStyle.OKOnly, "検索")
         End If
     End Sub
 
@@ -420,7 +419,6 @@ Partial Public Class FormWa
     End Sub
 
     Public Function NanNenTuki(ByVal strs As String, ByVal stre As String) As String
-        Dim str As String
         ' CDate always rejects 2/30 and rejects 2/29 outside leap years, so both are clamped to
         ' 2/28. "4/?" has no day and is read as the 15th. Each string must still parse after this,
         ' or CDate throws.
@@ -438,7 +436,6 @@ Partial Public Class FormWa
 
         Dim y As Integer = m \ 12
         m = m Mod 12
-        str = y & "/" & m
-        Return str
+        Return y & "/" & m
     End Function
 End Class

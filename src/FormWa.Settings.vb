@@ -277,8 +277,7 @@ Partial Public Class FormWa
             CsvWP.Close()
 
         Catch ex As Exception
-            Dim msg As MsgBoxResult
-            msg = MsgBox("和暦・尺貫の保存(VALRAREL4.csv)に失敗しました", MsgBoxStyle.OKOnly, "和暦・尺貫")
+            MsgBox("和暦・尺貫の保存(VALRAREL4.csv)に失敗しました", MsgBoxStyle.OKOnly, "和暦・尺貫")
         End Try
     End Sub
 #End Region
@@ -325,7 +324,7 @@ Partial Public Class FormWa
             Dim HairetuCnt As Integer = 0
             Dim Row1() As String
             ' 引用符を取り除き、タブをカンマに置き換える 
-            Csv1 = Csv1.Replace(Chr(&H22), "")
+            Csv1 = Csv1.Replace(ControlChars.Quote, "")
             Csv1 = Csv1.Replace(vbTab, ",")
 
             ' カンマで分割して配列に格納する 
@@ -410,10 +409,9 @@ Partial Public Class FormWa
         CsvWP.WriteLine("和暦データ" & "," & "和暦データを更新" & "," & Now)
 
         Do
-            CsvWarekiTmp = ""
             ' Line breaks in column 7 are turned back into "_" so each era stays on one CSV line.
-            CsvWarekiTmp = Wareki(7, LineCnt).Replace(Chr(13), "_")
-            CsvWarekiTmp = CsvWarekiTmp.Replace(Chr(10), "")
+            CsvWarekiTmp = Wareki(7, LineCnt).Replace(vbCr, "_")
+            CsvWarekiTmp = CsvWarekiTmp.Replace(vbLf, "")
             CsvWP.WriteLine(Wareki(0, LineCnt) & "," & Wareki(1, LineCnt) & "," _
                 & Wareki(2, LineCnt) & "," & Wareki(3, LineCnt) & "," & Wareki(4, LineCnt) & "," _
                 & Wareki(5, LineCnt) & "," & Wareki(6, LineCnt) & "," & CsvWarekiTmp)
