@@ -234,11 +234,6 @@ Partial Public Class FormWa
     Friend WithEvents LabelRi11 As System.Windows.Forms.Label
 #End Region
 
-    ''' <summary>
-    ''' UpDoFg is a Short, so it starts at 0 and holds only -32768 to 32767. Storing a larger
-    ''' Integer in it raises an OverflowException unless integer overflow checks are turned off for
-    ''' the project.
-    ''' </summary>
     Dim UpDoFg As Short
 
     Dim Disply As Integer

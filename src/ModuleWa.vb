@@ -7,9 +7,6 @@ Module ModuleWa
         Public YuMo() As Int16
         Public Cnt As Int16
 
-        ''' <summary>
-        ''' ReDim YuMo(5) gives six slots, 0 to 5; YuMo is Nothing until DimInit runs.
-        ''' </summary>
         Public Sub Initialize()
             ReDim YuMo(5)
         End Sub
