@@ -1,7 +1,7 @@
 Imports System.Runtime.InteropServices
 Imports Microsoft.VisualBasic
 ''' <summary>
-''' Pocket PC Ima
+''' Pocket PC IME
 ''' </summary>
 ''' <remarks>
 ''' インポートあり

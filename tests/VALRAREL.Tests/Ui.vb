@@ -1,7 +1,7 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Starts FormWa as Main does, and answers the dialogs (MsgBox, InputBox) that a job opens.
+''' Starts FormWa as Main does, and answers the dialogs (MsgBox, InputBox) that an action opens.
 ''' </summary>
 Module Ui
     Function Start() As FormWa
